@@ -7,7 +7,7 @@ Public Class Form6
         ' The string "5" is converted to Double, so "60" becomes 55; CDbl throws if the label text
         ' is not numeric.
         Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
-        ' Restart depends only on Form10.Label3 reading exactly "0"; Label2 is not checked here.
+        ' Form10 keeps Label3 equal to Label2, so this sees the level just set.
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
             Application.Restart()
