@@ -32,7 +32,7 @@ Partial Class Form11
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(680, 120)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "You escaped the ship in the pod and reached the nearest populated system. You survived."
+        Me.Label1.Text = "You escaped in the pod to the nearest populated system."
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Form11

@@ -32,7 +32,7 @@ Partial Class Form9
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(680, 120)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "You made it aboard the other damaged ship. Its air is thin, but you are still breathing."
+        Me.Label1.Text = "You are aboard the other damaged ship."
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Form9
