@@ -4,9 +4,8 @@ Public Class Form6
 
         Form3.Show()
         Me.Hide()
-        ' The string "5" is converted to Double, so "60" becomes 55; CDbl throws if the label text
-        ' is not numeric.
-        Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
+        ' Both strings are converted to Double, so "60" becomes 55; text that is not numeric throws.
+        Form10.Label2.Text = Form10.Label2.Text - "5"
         ' Form10 keeps Label3 equal to Label2, so this sees the level just set.
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
@@ -31,7 +30,7 @@ Public Class Form6
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click 'seach bed button
         MsgBox("You find nothing")
         Button4.Hide()
-        Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
+        Form10.Label2.Text = Form10.Label2.Text - "5"
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
             Application.Restart()
@@ -43,7 +42,7 @@ Public Class Form6
         ' Records the flashlight as a "1" flag on Form8.
         Form8.Label10.Text = "1"
         Button5.Hide()
-        Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
+        Form10.Label2.Text = Form10.Label2.Text - "5"
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
             Application.Restart()
@@ -53,7 +52,7 @@ Public Class Form6
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click 'acess computer button
         MsgBox("You find a bunch of personal messages")
         Button7.Hide()
-        Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
+        Form10.Label2.Text = Form10.Label2.Text - "5"
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
             Application.Restart()
@@ -66,7 +65,7 @@ Public Class Form6
         Button8.Hide()
         ' Searching the room reveals Examine, which in turn reveals the jump button.
         Button2.Show()
-        Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
+        Form10.Label2.Text = Form10.Label2.Text - "5"
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
             Application.Restart()
@@ -77,7 +76,7 @@ Public Class Form6
         Button1.Show()
         MsgBox("It looks like you might be able to jump to the other damaged ship")
         Button2.Hide()
-        Form10.Label2.Text = CDbl(Form10.Label2.Text) - "5"
+        Form10.Label2.Text = Form10.Label2.Text - "5"
         If Form10.Label3.Text = "0" Then
             MsgBox("You have run out of oxygen")
             Application.Restart()
